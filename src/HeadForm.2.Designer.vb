@@ -1,0 +1,4 @@
+Partial Class HeadForm
+    Inherits System.Windows.Forms.Form
+
+End Class

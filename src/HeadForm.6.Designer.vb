@@ -1,0 +1,4 @@
+Partial Class HeadForm
+    Inherits Form
+
+End Class

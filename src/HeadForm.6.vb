@@ -28,7 +28,7 @@ Partial Public Class HeadForm
     ''' Writes a red uppercase title and a black body as one entry, with the same alignment for
     ''' both.
     ''' </summary>
-    Private Sub LineEntry(ScreenToUse As RichTextBox, Title As String, Body As String, SameLine As Boolean, PrecedingLine As Boolean, TextPosition As String)
+    Private Sub LineEntry(ScreenToUse As RichTextBox, Title As String, Body As String, SameLine As Boolean, Optional PrecedingLine As Boolean = False, Optional TextPosition As String = "Left")
         Dim Leader As String
         ' Removes every "Final" in the title, matching case, before the emptiness check.
         Title = Title.Replace("Final", "")

@@ -135,7 +135,14 @@ Partial Public Class HeadForm
 
     End Sub
     Private Sub ASSIGN_HOLYWEEK()
+        Dim Readings As String = ""
 
+        ' The day's Triodion readings, one a line; empty boxes are left out.
+        For Each ReadingBox As TextBox In {TvReading1TextBox, TvReading2TextBox, TvReading3TextBox, TvReading4TextBox, TvReading5TextBox, TvReading6TextBox, TvReading7TextBox, TvReading8TextBox, TvReading9TextBox}
+            If ReadingBox.Text.Trim.Length > 0 Then Readings = Readings & ReadingBox.Text.Trim & vbCrLf
+        Next
+
+        LineEntry(TypiconRichTextBox, "READINGS:", Readings, False, True, "Left")
 
     End Sub
     Private Sub ASSIGN_ANTIPHONS()

@@ -90,6 +90,24 @@ Partial Public Class HeadForm
 
     End Sub
 
+    Private Sub BindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles MenaionBindingSource.ListChanged, TriodionBindingSource.ListChanged, DetailedMenaionBindingSource.ListChanged, WorkMenaionBindingSource.ListChanged, MvReadingsBindingSource.ListChanged, DetailedTriodionBindingSource.ListChanged, TvReadingsBindingSource.ListChanged, AfterCrossBindingSource.ListChanged, SpecialSunBindingSource.ListChanged, DetailedSSunBindingSource.ListChanged, SSnReadingsBindingSource.ListChanged, SpecialSaturdayBindingSource.ListChanged, DetailedSSatBindingSource.ListChanged, SStReadingsBindingSource.ListChanged, DailyBindingSource.ListChanged, DetailedDailyBindingSource.ListChanged, OCTOECHOSBindingSource.ListChanged, EothenaBindingSource.ListChanged, CalculatedTableBindingSource.ListChanged, CheckerBoardBindingSource.ListChanged, TRISAGIONtextBindingSource.ListChanged, LOGUsersBindingSource.ListChanged, SimilarCodeTankBindingSource.ListChanged
+        ' A filter that leaves no row blanks the text boxes bound to it, as .NET's bindings do;
+        ' Mono's keep the last row's values, which would leak into the composed page.
+        If sender.Count > 0 Then Return
+        ClearBoundBoxes(Me, sender)
+    End Sub
+
+    Private Sub ClearBoundBoxes(Parent As Control, Source As BindingSource)
+        For Each Child As Control In Parent.Controls
+            If TypeOf Child Is TextBox AndAlso Child.DataBindings.Cast(Of Binding).Any(Function(b) b.DataSource Is Source) Then Child.Text = ""
+            ClearBoundBoxes(Child, Source)
+        Next
+    End Sub
+
+    Private Sub TabPage8_DoubleClick(sender As Object, e As EventArgs) Handles TabPage8.DoubleClick
+        USERS_LOG.ShowDialog()
+    End Sub
+
     Private Sub HeadForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Pooled SQL connections are closed before Environment.Exit ends the whole process.
         SqlConnection.ClearAllPools()

@@ -3633,7 +3633,7 @@ Partial Class HeadForm
         Me.LOGIndexTextBox.Name = "LOGIndexTextBox"
         Me.LOGIndexTextBox.Size = New System.Drawing.Size(250, 22)
         Me.LOGIndexTextBox.TabIndex = 0
-        Me.LOGIndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LOGUsersBindingSource, "LOGIndex", True))
+        Me.LOGIndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LOGUsersBindingSource, "LOGIndex", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         '
         'LOGDateTextBox
         '
@@ -3641,7 +3641,7 @@ Partial Class HeadForm
         Me.LOGDateTextBox.Name = "LOGDateTextBox"
         Me.LOGDateTextBox.Size = New System.Drawing.Size(250, 22)
         Me.LOGDateTextBox.TabIndex = 1
-        Me.LOGDateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LOGUsersBindingSource, "LOGDate", True))
+        Me.LOGDateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LOGUsersBindingSource, "LOGDate", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         '
         'LOGTimeTextBox
         '
@@ -3649,7 +3649,7 @@ Partial Class HeadForm
         Me.LOGTimeTextBox.Name = "LOGTimeTextBox"
         Me.LOGTimeTextBox.Size = New System.Drawing.Size(250, 22)
         Me.LOGTimeTextBox.TabIndex = 2
-        Me.LOGTimeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LOGUsersBindingSource, "LOGTime", True))
+        Me.LOGTimeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LOGUsersBindingSource, "LOGTime", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         '
         'LOGUserNameTextBox
         '
@@ -3657,7 +3657,7 @@ Partial Class HeadForm
         Me.LOGUserNameTextBox.Name = "LOGUserNameTextBox"
         Me.LOGUserNameTextBox.Size = New System.Drawing.Size(250, 22)
         Me.LOGUserNameTextBox.TabIndex = 3
-        Me.LOGUserNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LOGUsersBindingSource, "LOGUserName", True))
+        Me.LOGUserNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LOGUsersBindingSource, "LOGUserName", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         '
         'LOGPCNameTextBox
         '
@@ -3665,7 +3665,7 @@ Partial Class HeadForm
         Me.LOGPCNameTextBox.Name = "LOGPCNameTextBox"
         Me.LOGPCNameTextBox.Size = New System.Drawing.Size(250, 22)
         Me.LOGPCNameTextBox.TabIndex = 4
-        Me.LOGPCNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LOGUsersBindingSource, "LOGPCName", True))
+        Me.LOGPCNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LOGUsersBindingSource, "LOGPCName", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         '
         'LOGOSTextBox
         '
@@ -3673,7 +3673,7 @@ Partial Class HeadForm
         Me.LOGOSTextBox.Name = "LOGOSTextBox"
         Me.LOGOSTextBox.Size = New System.Drawing.Size(250, 22)
         Me.LOGOSTextBox.TabIndex = 5
-        Me.LOGOSTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LOGUsersBindingSource, "LOGOS", True))
+        Me.LOGOSTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LOGUsersBindingSource, "LOGOS", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         '
         'LOGVersionTextBox
         '
@@ -3681,7 +3681,7 @@ Partial Class HeadForm
         Me.LOGVersionTextBox.Name = "LOGVersionTextBox"
         Me.LOGVersionTextBox.Size = New System.Drawing.Size(250, 22)
         Me.LOGVersionTextBox.TabIndex = 6
-        Me.LOGVersionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LOGUsersBindingSource, "LOGVersion", True))
+        Me.LOGVersionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LOGUsersBindingSource, "LOGVersion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         '
         'LOGPlatformTextBox
         '
@@ -3689,7 +3689,7 @@ Partial Class HeadForm
         Me.LOGPlatformTextBox.Name = "LOGPlatformTextBox"
         Me.LOGPlatformTextBox.Size = New System.Drawing.Size(250, 22)
         Me.LOGPlatformTextBox.TabIndex = 7
-        Me.LOGPlatformTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LOGUsersBindingSource, "LOGPlatform", True))
+        Me.LOGPlatformTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LOGUsersBindingSource, "LOGPlatform", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         '
         'PictureBox1
         '

@@ -172,6 +172,8 @@ Partial Public Class HeadForm
         Me.LOGUsersTableAdapter.Fill(Me.Nordedor_QualeNorDataSet.LOGUsers)
 
         LOGUsersBindingSource.AddNew()
+        ' Mono's AddNew leaves the position on the old row; the boxes below must fill the new one.
+        LOGUsersBindingSource.Position = LOGUsersBindingSource.Count - 1
 
         ' Get current OS language/region
         Dim cultureInfo As CultureInfo = CultureInfo.CurrentCulture
@@ -191,7 +193,8 @@ Partial Public Class HeadForm
             LOGPlatformTextBox.Text = EnteredEmail
         End If
 
-        ' Pushes the focused control's pending edit into the new row before EndEdit.
+        ' Pushes the focused control's pending edit into the new row before EndEdit. The log boxes
+        ' also write on each change, as Mono has neither this Validate nor EndEdit's pull of the boxes.
         Validate()
 
         LOGUsersBindingSource.EndEdit()

@@ -38,7 +38,7 @@ Public Module UiThread
         Marshal.Invoke(Work)
     End Sub
 
-    ' Queues an answer for the next dialog whose title contains TitlePart.
+    ' Queues an answer for the next dialog whose title contains TitlePart, or whose class is named so.
     Public Sub Answer(TitlePart As String, Act As Action(Of Form))
         SyncLock Answers
             Answers.Add(New KeyValuePair(Of String, Action(Of Form))(TitlePart, Act))
@@ -58,7 +58,7 @@ Public Module UiThread
             Pending = Answers(0)
         End SyncLock
         For Each Open As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If Open.Visible AndAlso Open.Text.Contains(Pending.Key) Then
+            If Open.Visible AndAlso (Open.Text.Contains(Pending.Key) OrElse Open.GetType().Name = Pending.Key) Then
                 SyncLock Answers
                     Answers.RemoveAt(0)
                 End SyncLock

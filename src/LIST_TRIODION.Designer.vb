@@ -154,6 +154,7 @@ Partial Class LIST_TRIODION
         '
         'TriodionDataGridView
         '
+        Me.TriodionDataGridView.AllowUserToAddRows = False
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle1.BackColor = System.Drawing.SystemColors.Info
         Me.TriodionDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
@@ -241,6 +242,7 @@ Partial Class LIST_TRIODION
         '
         'SimilarCodeTankDataGridView
         '
+        Me.SimilarCodeTankDataGridView.AllowUserToAddRows = False
         DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle4.BackColor = System.Drawing.SystemColors.Info
         Me.SimilarCodeTankDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle4

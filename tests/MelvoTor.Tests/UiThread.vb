@@ -7,6 +7,7 @@ Public Module UiThread
     Private Marshal As Control
     Private ReadOnly Answers As New List(Of KeyValuePair(Of String, Action(Of Form)))
     Private Started As Boolean
+    Private Stuck As Boolean
 
     Private Sub Start()
         If Started Then Return
@@ -28,14 +29,22 @@ Public Module UiThread
         Ready.WaitOne()
     End Sub
 
+    ' Runs Work on the loop thread. A dialog that no answer fits would hold the loop for good, so
+    ' after 20 minutes this and every later call fail.
     Public Function OnUi(Of T)(Work As Func(Of T)) As T
         Start()
-        Return CType(Marshal.Invoke(Work), T)
+        Assert.False(Stuck, "the message loop is held by an unanswered dialog")
+        Dim Call1 = Marshal.BeginInvoke(Work)
+        Stuck = Not Call1.AsyncWaitHandle.WaitOne(TimeSpan.FromMinutes(20))
+        Assert.False(Stuck, "the message loop is held by an unanswered dialog")
+        Return CType(Marshal.EndInvoke(Call1), T)
     End Function
 
     Public Sub OnUi(Work As Action)
-        Start()
-        Marshal.Invoke(Work)
+        OnUi(Function()
+                 Work()
+                 Return True
+             End Function)
     End Sub
 
     ' Queues an answer for the next dialog whose title contains TitlePart, or whose class is named so.

@@ -7,8 +7,7 @@
 '
 ' Start:  dotnet run --project stubs/SqlServer -- <database file> [<script.sql> ...]
 ' The scripts run once, in order, only when the database file did not exist before.
-' Set SQLSERVER_STUB_TRACE=1 to print every statement it runs, SQLSERVER_STUB_PORT to
-' listen on another port than 1433.
+' Set SQLSERVER_STUB_TRACE=1 to print every statement it runs.
 
 Imports System.IO
 Imports System.Net
@@ -18,8 +17,8 @@ Imports Microsoft.Data.Sqlite
 
 Module Program
 
-    ''' <summary>TCP port, 1433 unless SQLSERVER_STUB_PORT says otherwise (for tests run side by side).</summary>
-    Public ReadOnly Port As Integer = PortSetting()
+    ''' <summary>TCP port that SQL Server listens on.</summary>
+    Public Const Port As Integer = 1433
 
     ''' <summary>Connection string of the SQLite database file, shared by all sessions.</summary>
     Public ConnectionString As String
@@ -78,11 +77,6 @@ Module Program
             Dim worker As New Thread(AddressOf session.Run) With {.IsBackground = True}
             worker.Start()
         Loop
-    End Function
-
-    Private Function PortSetting() As Integer
-        Dim value As Integer
-        Return If(Integer.TryParse(Environment.GetEnvironmentVariable("SQLSERVER_STUB_PORT"), value), value, 1433)
     End Function
 
     Function OpenDatabase() As SqliteConnection

@@ -156,11 +156,19 @@ Public Class StartupTests
 
     <Fact>
     Public Sub ClosingTheMainWindowEndsTheProcess()
+        ' The tests' own main window may be open too: the program's is the one that is new.
+        Dim Others = Xdotool("search --onlyvisible --name ""Copyright.*Version""").Split(ChrW(10))
         Dim Program = StartProgram()
         Try
             Reply("W A R N I N G")
             Reply("CYBERTYPICON Version", "MASTER")
-            Dim Window = Xdotool("search --sync --onlyvisible --pid " & Program.Id & " --name ""Copyright.*Version""").Split(ChrW(10)).First()
+            Dim Window As String = Nothing
+            Dim Until = Now.AddSeconds(60)
+            Do While Window Is Nothing AndAlso Now < Until
+                Threading.Thread.Sleep(500)
+                Window = Xdotool("search --onlyvisible --name ""Copyright.*Version""").Split(ChrW(10)).Except(Others).FirstOrDefault(Function(w) w <> "")
+            Loop
+            Assert.NotNull(Window)
             Threading.Thread.Sleep(3000)
             CloseWindow(Window)
             Assert.True(Program.WaitForExit(30000), "the program did not end")

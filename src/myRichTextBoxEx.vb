@@ -11,15 +11,11 @@ Public Class myRichTextBoxEx
         ' Printed through System.Drawing.Printing on the default printer, page after page.
         Using PrintDoc As New PrintDocument()
             PrintDoc.DocumentName = "TYPICON"
-            AddHandler PrintDoc.BeginPrint, AddressOf BeginPrintPages
+            PrintFrom = 0
             AddHandler PrintDoc.PrintPage, AddressOf PrintOnePage
             PrintDoc.Print()
         End Using
 
-    End Sub
-
-    Private Sub BeginPrintPages(sender As Object, e As PrintEventArgs)
-        PrintFrom = 0
     End Sub
 
     Private Sub PrintOnePage(sender As Object, e As PrintPageEventArgs)

@@ -7,7 +7,6 @@
 '
 ' Start:  dotnet run --project stubs/SqlServer -- <database file> [<script.sql> ...]
 ' The scripts run once, in order, only when the database file did not exist before.
-' Set SQLSERVER_STUB_TRACE=1 to print every statement it runs.
 
 Imports System.IO
 Imports System.Net
@@ -22,9 +21,6 @@ Module Program
 
     ''' <summary>Connection string of the SQLite database file, shared by all sessions.</summary>
     Public ConnectionString As String
-
-    ''' <summary>True when each statement should be printed.</summary>
-    Public TraceStatements As Boolean = Environment.GetEnvironmentVariable("SQLSERVER_STUB_TRACE") = "1"
 
     Private ReadOnly ConsoleLock As New Object()
 

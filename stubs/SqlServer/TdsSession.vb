@@ -89,7 +89,6 @@ Friend Class TdsSession
         Try
             _stream = _client.GetStream()
             _database = OpenDatabase()
-            If TraceStatements Then Log($"session {_sessionId}: connected")
             Do
                 Dim type, status As Integer
                 Dim data = ReadMessage(type, status)
@@ -112,7 +111,6 @@ Friend Class TdsSession
                     Case TransactionMessage
                         RunTransactionRequest(data, reply)
                     Case AttentionMessage
-                        If TraceStatements Then Log($"session {_sessionId}: attention")
                         WriteDone(reply, DoneToken, DoneAttention, 0, 0)
                     Case Else
                         WriteError(reply, $"TDS message type {type} is not supported by the stand-in.")
@@ -130,7 +128,6 @@ Friend Class TdsSession
             If _transaction IsNot Nothing Then _transaction.Dispose()
             If _database IsNot Nothing Then _database.Dispose()
             _client.Close()
-            If TraceStatements Then Log($"session {_sessionId}: closed")
         End Try
     End Sub
 
@@ -258,7 +255,6 @@ Friend Class TdsSession
 
     ''' <summary>Connection reset from the client's pool: ends an open transaction unless told to keep it.</summary>
     Private Sub ResetSession(reply As TdsWriter, keepTransaction As Boolean)
-        If TraceStatements Then Log($"session {_sessionId}: reset connection")
         If Not keepTransaction AndAlso _transaction IsNot Nothing Then EndTransaction()
         Dim change As New TdsWriter()
         change.WriteByte(18)
@@ -281,7 +277,6 @@ Friend Class TdsSession
                     _transaction = _database.BeginTransaction()
                     _transactionId = Interlocked.Increment(_nextTransactionId)
                     WriteTransactionChange(reply, 8, _transactionId, 0)
-                    If TraceStatements Then Log($"session {_sessionId}: begin transaction {_transactionId}")
                 Case 7, 8
                     If _transaction Is Nothing Then
                         Throw New InvalidOperationException($"The {If(request = 7, "COMMIT", "ROLLBACK")} TRANSACTION request has no corresponding BEGIN TRANSACTION.")
@@ -297,7 +292,6 @@ Friend Class TdsSession
                         End Try
                     End If
                     WriteTransactionChange(reply, If(request = 7, 9, 10), 0, _transactionId)
-                    If TraceStatements Then Log($"session {_sessionId}: {If(request = 7, "commit", "rollback")} transaction {_transactionId}")
                 Case Else
                     Throw New InvalidOperationException($"Transaction manager request {request} is not supported by the stand-in.")
             End Select
@@ -493,12 +487,6 @@ Friend Class TdsSession
     ''' <summary>Runs one statement; returns the DONE status, current command and row count.</summary>
     Private Function Execute(statement As String, parameters As List(Of KeyValuePair(Of String, Object)),
                              result As TdsWriter) As (Status As Integer, Command As Integer, Count As Long)
-        If TraceStatements Then
-            Log($"session {_sessionId}: {Shorten(statement)}")
-            For Each parameter In parameters
-                Log($"    {parameter.Key} = {Shorten(If(TypeOf parameter.Value Is DBNull, "NULL", Convert.ToString(parameter.Value, CultureInfo.InvariantCulture)))}")
-            Next
-        End If
         Using command = _database.CreateCommand()
             command.CommandText = statement
             command.Transaction = _transaction

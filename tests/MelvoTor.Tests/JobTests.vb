@@ -6,7 +6,8 @@ Imports MelvoTor.nordedor_QualeNorDataSetTableAdapters
 ' The main window's other jobs, each run as a user runs it, its result read back.
 Public Class JobTests
 
-    Private Shared Function Command(Program As String, Arguments As String) As String
+    ' Runs a command of the machine and returns what it printed.
+    Friend Shared Function Command(Program As String, Arguments As String) As String
         Dim Info As New ProcessStartInfo(Program, Arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True}
         Using Run = Process.Start(Info)
             Dim Output = Run.StandardOutput.ReadToEnd()

@@ -14,12 +14,7 @@ Public Class StartupTests
     End Function
 
     Private Shared Function Xdotool(Arguments As String) As String
-        Dim Info As New ProcessStartInfo("xdotool", Arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        Using Run = Process.Start(Info)
-            Dim Output = Run.StandardOutput.ReadToEnd()
-            Run.WaitForExit()
-            Return Output.Trim()
-        End Using
+        Return JobTests.Command("xdotool", Arguments).Trim()
     End Function
 
     ' Waits for the window named Name (a pattern), types Entry there if given, presses Keys,

@@ -8,7 +8,7 @@ Imports MelvoTor.nordedor_QualeNorDataSetTableAdapters
 Public Class StartupTests
 
     Private Shared Function StartProgram() As Process
-        Dim Exe = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MelvoTor.exe")
+        Dim Exe = GetType(HeadForm).Assembly.Location
         Dim Info As New ProcessStartInfo("mono", """" & Exe & """") With {.UseShellExecute = False}
         Return Process.Start(Info)
     End Function

@@ -48,11 +48,39 @@ Public Class LIST_TRIODION
         Dim x As Integer = (PrintDocument1.DefaultPageSettings.PaperSize.Width / 2) - (bm.Width / 2)
         Dim y As Integer = (PrintDocument1.DefaultPageSettings.PaperSize.Height / 2) - (bm.Height / 2)
         Me.DrawToBitmap(bm, New Rectangle(0, 0, Me.Width, Me.Height))
+        DrawControls(Me, bm)
         e.Graphics.DrawImage(bm, x, y)
 
     End Sub
+
+    ' Under Mono a control's DrawToBitmap paints the control alone, without the controls it holds:
+    ' these are drawn over it, back to front, where they stand in the window.
+    Private Sub DrawControls(Holder As Control, bm As Bitmap)
+        For i As Integer = Holder.Controls.Count - 1 To 0 Step -1
+            Dim Shown As Control = Holder.Controls(i)
+            If Shown.Visible Then
+                Shown.DrawToBitmap(bm, New Rectangle(Holder.RectangleToScreen(Shown.Bounds).Location - Me.Location, Shown.Size))
+                DrawControls(Shown, bm)
+            End If
+        Next
+    End Sub
+
+    ' Mono's print preview leaves its printer button to the program: it prints the page on the
+    ' printer that the print dialog chose.
+    Private Sub PreviewToolBar_ButtonClick(sender As Object, e As ToolBarButtonClickEventArgs)
+        If e.Button.ToolTipText = "Print" Then
+            PrintDocument1.PrintController = New Printing.StandardPrintController()
+            PrintDocument1.Print()
+        End If
+    End Sub
     Private Sub LIST_Print_Click(sender As Object, e As EventArgs) Handles LIST_Print.Click
         If PrintDialog1.ShowDialog = DialogResult.OK Then
+            ' Mono's print dialog gives the document a controller that prints on paper, through
+            ' which the preview would print instead of showing the page: the preview gets its own.
+            PrintDocument1.PrintController = New Printing.StandardPrintController()
+            For Each Bar As ToolBar In PrintPreviewDialog1.Controls.OfType(Of ToolBar)()
+                AddHandler Bar.ButtonClick, AddressOf PreviewToolBar_ButtonClick
+            Next
             PrintPreviewDialog1.ShowDialog()
         End If
         Close()

@@ -66,6 +66,11 @@ Public Class JobTests
         Assert.Contains("APOLYSIS:", Text)
         Assert.Contains("NOTE LINE 120", Text)
         Assert.True(Text.Split(ChrW(12)).Count(Function(p) p.Trim().Length > 0) > 1, "one page only")
+        ' A line wider than the paper is printed whole, wrapped within the margins.
+        Dim Collapse = Function(s As String) String.Join(" ", s.Split(CType(Nothing, Char()), StringSplitOptions.RemoveEmptyEntries))
+        Dim Prayer = PageLines().First(Function(l) l.StartsWith("ANTIPHONS' PRAYER:"))
+        Assert.True(Prayer.Length > 150, Prayer)
+        Assert.Contains(Collapse(Prayer), Collapse(Text))
         ' The page is composed again after printing.
         Assert.DoesNotContain("NOTE LINE 1", PageLines())
     End Sub
@@ -117,14 +122,30 @@ Public Class JobTests
                             Seen.Add(f.GetType().Name)
                             Click(f, "OK")
                         End Sub)
+        Dim Pages As Printing.PreviewPageInfo() = Nothing
+        Dim Page As Bitmap = Nothing
         Answer("PrintPreviewDialog", Sub(f)
                                          Seen.Add(f.GetType().Name)
+                                         ' The preview lays out its pages when it paints; Mono keeps them in page_infos.
+                                         Dim Preview = AllControls(f).OfType(Of PrintPreviewControl)().First()
+                                         Preview.Refresh()
+                                         Pages = GetType(PrintPreviewControl).GetField("page_infos", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Preview)
+                                         If Pages.Length > 0 Then Page = New Bitmap(Pages(0).Image)
                                          f.Close()
                                      End Sub)
         OnUi(Sub() Window.Coordinate.PerformClick())
         Assert.Equal(0, PendingAnswers())
         Assert.Equal("PrintPreviewDialog", Seen.Last())
         Assert.Equal(2, Seen.Count)
+        ' The page is the list window's picture: the grid's dark text, not one flat colour.
+        Assert.Equal(1, Pages.Length)
+        Dim Dark = 0
+        For x = 0 To Page.Width - 1
+            For y = 0 To Page.Height - 1
+                If Page.GetPixel(x, y).GetBrightness() < 0.25 Then Dark += 1
+            Next
+        Next
+        Assert.True(Dark > 3000, "dark pixels: " & Dark)
     End Sub
 
     <Fact>

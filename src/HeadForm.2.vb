@@ -51,7 +51,7 @@ Partial Public Class HeadForm
     Private Sub SundaysIndexChanges()
         If DatePicker.Value.DayOfWeek = DayOfWeek.Sunday Then
             Dim TriodionStart As Date = DateAdd(DateInterval.Day, -70, EasterDate)
-            Dim JanuaryFirstofThisYear As Date = CDate("1/6/" & EasterDate.Year)
+            Dim JanuaryFirstofThisYear As Date = New Date(EasterDate.Year, 1, 6)
             ' Adds 7 minus the weekday, with Sunday as 0, so the result is always the first Sunday
             ' strictly after January 6, one to seven days later; a Wednesday January 6 gives
             ' Sunday January 10.
@@ -160,7 +160,7 @@ Partial Public Class HeadForm
     ''' </summary>
     Private Sub FindACATHISTdates()
 
-        PreviousFridayDate = CDate("3/25/" & DatePicker.Value.Year)      ' Setting date March 25th as the "seed" from where to calculate the Acathists dates
+        PreviousFridayDate = New Date(DatePicker.Value.Year, 3, 25)      ' Setting date March 25th as the "seed" from where to calculate the Acathists dates
         ' The date is moved back before it is tested, so March 25 itself never counts: if it is a
         ' Friday, Acathist5 is March 18 and, in a common year, Acathist1 is February 18. The loop
         ' ends within seven steps.
@@ -215,9 +215,12 @@ Partial Public Class HeadForm
                 CalendarBoxBOTTOM.Text = MENAIONshortFEAST.Text.Trim
                 DetailedDescription2 = M_FeastTextBox.Text.Trim
             Case "T"
-                ' Without the Contains test, a missing " -" makes InStr return 0 and Left return
-                ' "", so the second line stays empty.
-                CalendarBoxBOTTOM.Text = Microsoft.VisualBasic.Left(T_FeastTextBox.Text, (InStr(T_FeastTextBox.Text.Trim, " -"))).Trim
+                ' A missing " -" keeps the whole text, as in the first switch.
+                If T_FeastTextBox.Text.Contains(" -") Then
+                    CalendarBoxBOTTOM.Text = Microsoft.VisualBasic.Left(T_FeastTextBox.Text, (InStr(T_FeastTextBox.Text.Trim, " -"))).Trim
+                Else
+                    CalendarBoxBOTTOM.Text = T_FeastTextBox.Text.Trim
+                End If
                 DetailedDescription2 = T_FeastTextBox.Text.Trim
             Case "AC"
                 CalendarBoxBOTTOM.Text = AC_FeastTextBox.Text.Trim
@@ -357,12 +360,17 @@ Partial Public Class HeadForm
         End Select
     End Sub
 
+    Private OriginalTextBoxTops As New System.Collections.Generic.Dictionary(Of System.Windows.Forms.TextBox, Integer)
+
     Private Sub RemoveEmptyTextBoxes(MyPage As TabPage)
 
-        ' The order is taken before any Top is changed, since the loop below rewrites Top and
+        ' The order is taken from each box's Top as first seen, since the loop below rewrites Top and
         ' would otherwise reorder the boxes. Only text boxes placed directly on the page are
         ' handled.
-        Dim AllTextBoxes = MyPage.Controls.OfType(Of System.Windows.Forms.TextBox).OrderBy(Function(tb) tb.Top).ThenBy(Function(tb) tb.Left).ToList
+        For Each box In MyPage.Controls.OfType(Of System.Windows.Forms.TextBox)
+            If Not OriginalTextBoxTops.ContainsKey(box) Then OriginalTextBoxTops(box) = box.Top
+        Next
+        Dim AllTextBoxes = MyPage.Controls.OfType(Of System.Windows.Forms.TextBox).OrderBy(Function(tb) OriginalTextBoxTops(tb)).ThenBy(Function(tb) tb.Left).ToList
         Dim VisibleTextBoxes = AllTextBoxes.Where(Function(tb) Not String.IsNullOrWhiteSpace(tb.Text)).ToList
 
         For Each tb In AllTextBoxes

@@ -64,6 +64,20 @@ Public Class DayTests
     End Sub
 
     <Fact>
+    Public Sub DayComposesUnderDayFirstRegionalSettings()
+        ShowDay(#12/11/2027#)
+        ' The window's thread runs each call under the caller's culture.
+        Dim Before = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+            Page(#12/12/2027#)
+            Assert.Equal({"SUNDAY OF THE HOLY FOREFATHERS OF CHRIST", "St. Spyridon the Wonderworker", "5", "JN 20:11-18", "COL 3:4-11", "LK 14:16-24 ", "", "Cyan", "Black"}, Boxes())
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Before
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub DateButtonsStepByDayWeekAndYear()
         Dim Window = Main()
         ShowDay(#3/10/2027#)

@@ -27,7 +27,7 @@ Partial Public Class HeadForm
         If (Current >= 169 AndAlso Current <= 180) OrElse
        (Current >= 214 AndAlso Current <= 218) OrElse
        (Current >= 220 AndAlso Current <= 227) OrElse
-       (Current >= 345 AndAlso Current <= 358) Then
+       (Current >= 345 AndAlso Current <= 356) Then
 
             ' This applies whatever the weekday. Because the chain is ElseIf, an index in these
             ' ranges never reaches the single-day rules below.
@@ -218,8 +218,8 @@ Partial Public Class HeadForm
             Case "SS"
                 IsodhikonText = DSS_IsozikonTextBox.Text
             Case Else
-                ' Any unlisted or empty designator takes the calendar text.
-                IsodhikonText = IsozikonCALTextBox.Text
+                ' Any unlisted or empty designator takes the calendar text when it is not blank.
+                If IsozikonCALTextBox.Text.Trim.Length > 0 Then IsodhikonText = IsozikonCALTextBox.Text
         End Select
 
         LineEntry(TypiconRichTextBox, "ISOZIKON: ", IsodhikonText.Trim, True, True, "Left")

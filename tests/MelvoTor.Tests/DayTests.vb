@@ -61,6 +61,15 @@ Public Class DayTests
         Assert.Equal({"", "", "", "", "", "", "", "Violet", "Black"}, Boxes())
         Assert.Contains("MENAION FEAST CLASS:", Lines)
         Assert.DoesNotContain(Lines, Function(l) l.Contains("Quadratus"))
+        ' With no isozikon of the day, the weekday's is sung.
+        Assert.Contains(Lines, Function(l) l.StartsWith("ISOZIKON: Come, let us worship and fall down before Christ."))
+    End Sub
+
+    <Fact>
+    Public Sub FridayBeforeTheNativityEveOnASaturdayIsTheStrictParamonyFast()
+        Dim Lines = Page(#12/22/2028#)
+        Assert.Contains("FASTING AND ABSTINENCE GUIDELINES: PARAMONY FAST * Refrain from eating until noon and Abstinence from meat and meat products, eggs and cheese.", Lines)
+        Assert.Equal("Violet", Boxes()(7))
     End Sub
 
     <Fact>

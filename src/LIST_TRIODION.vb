@@ -50,6 +50,7 @@ Public Class LIST_TRIODION
         Me.DrawToBitmap(bm, New Rectangle(0, 0, Me.Width, Me.Height))
         DrawControls(Me, bm)
         e.Graphics.DrawImage(bm, x, y)
+        bm.Dispose()
 
     End Sub
 

@@ -15,7 +15,14 @@ Public Class USERS_LOG
         Me.Validate()
         Me.LOGUsersBindingSource.EndEdit()
         ' Saves deletions and edits to LOGUsers, the only table adapter the manager holds.
-        Me.TableAdapterManager.UpdateAll(Me.Nordedor_QualeNorDataSet)
+        Try
+            Me.TableAdapterManager.UpdateAll(Me.Nordedor_QualeNorDataSet)
+        Catch ex As Exception
+            If MessageBox.Show(ex.Message & vbCrLf & "Close without saving?", Me.Text, MessageBoxButtons.YesNo) = DialogResult.No Then
+                e.Cancel = True
+                Return
+            End If
+        End Try
         Me.LOGUsersBindingSource.Dispose()
         Me.LOGUsersBindingSource = Nothing
     End Sub

@@ -1,4 +1,0 @@
-Partial Class HeadForm
-    Inherits Form
-
-End Class

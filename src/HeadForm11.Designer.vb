@@ -1,4 +1,0 @@
-Partial Class HeadForm
-    Inherits System.Windows.Forms.Form
-
-End Class

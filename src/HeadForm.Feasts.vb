@@ -51,16 +51,16 @@ Partial Public Class HeadForm
     Private Sub SundaysIndexChanges()
         If DatePicker.Value.DayOfWeek = DayOfWeek.Sunday Then
             Dim TriodionStart As Date = DateAdd(DateInterval.Day, -70, EasterDate)
-            Dim JanuaryFirstofThisYear As Date = New Date(EasterDate.Year, 1, 6)
+            Dim EpiphanyOfThisYear As Date = New Date(EasterDate.Year, 1, 6)
             ' Adds 7 minus the weekday, with Sunday as 0, so the result is always the first Sunday
             ' strictly after January 6, one to seven days later; a Wednesday January 6 gives
             ' Sunday January 10.
-            Dim MondayAfterEpiphany As Date = DateAdd(DateInterval.Day, 7 - CInt(JanuaryFirstofThisYear.DayOfWeek), JanuaryFirstofThisYear)
+            Dim SundayAfterEpiphany As Date = DateAdd(DateInterval.Day, 7 - CInt(EpiphanyOfThisYear.DayOfWeek), EpiphanyOfThisYear)
             ' Both dates are Sundays, so the week count is their distance in weeks. TriodionStart
             ' normally comes later, which makes DateDiff negative, hence Abs. Taking one away
             ' leaves the number of Sundays strictly between them: 21 days apart gives 2, the
             ' Sundays 7 and 14 days on.
-            Dim StartPointOffset As Integer = Math.Abs(DateDiff(DateInterval.WeekOfYear, TriodionStart, MondayAfterEpiphany)) - 1
+            Dim StartPointOffset As Integer = Math.Abs(DateDiff(DateInterval.WeekOfYear, TriodionStart, SundayAfterEpiphany)) - 1
             Select Case DatePicker.Value.Month
                 Case 1, 2
                     ' Each case renumbers exactly the Sundays counted above; in cases 3 and 4 the
@@ -70,45 +70,45 @@ Partial Public Class HeadForm
                         Case 1
                             ' Comparing short date strings drops the time part that
                             ' DatePicker.Value carries.
-                            If DatePicker.Value.ToShortDateString = DateAdd(DateInterval.Day, 7, MondayAfterEpiphany).ToShortDateString Then
+                            If DatePicker.Value.ToShortDateString = DateAdd(DateInterval.Day, 7, SundayAfterEpiphany).ToShortDateString Then
                                 AfterCrossFeastIndex = 105
                                 TriodionIndex = 350
                             End If
                         Case 2
-                            If DatePicker.Value.ToShortDateString = DateAdd(DateInterval.Day, 7, MondayAfterEpiphany).ToShortDateString Then
+                            If DatePicker.Value.ToShortDateString = DateAdd(DateInterval.Day, 7, SundayAfterEpiphany).ToShortDateString Then
                                 AfterCrossFeastIndex = 84
                                 TriodionIndex = 329
                             End If
-                            If DatePicker.Value.ToShortDateString = DateAdd(DateInterval.Day, 14, MondayAfterEpiphany).ToShortDateString Then
+                            If DatePicker.Value.ToShortDateString = DateAdd(DateInterval.Day, 14, SundayAfterEpiphany).ToShortDateString Then
                                 AfterCrossFeastIndex = 105
                                 TriodionIndex = 350
                             End If
                         Case 3
-                            If DatePicker.Value.ToShortDateString = DateAdd(DateInterval.Day, 7, MondayAfterEpiphany).ToShortDateString Then
+                            If DatePicker.Value.ToShortDateString = DateAdd(DateInterval.Day, 7, SundayAfterEpiphany).ToShortDateString Then
                                 AfterCrossFeastIndex = 84
                                 TriodionIndex = 329
                             End If
-                            If DatePicker.Value.ToShortDateString = DateAdd(DateInterval.Day, 14, MondayAfterEpiphany).ToShortDateString Then
+                            If DatePicker.Value.ToShortDateString = DateAdd(DateInterval.Day, 14, SundayAfterEpiphany).ToShortDateString Then
                                 AfterCrossFeastIndex = 105
                                 TriodionIndex = 350
                             End If
-                            If DatePicker.Value.ToShortDateString = DateAdd(DateInterval.Day, 21, MondayAfterEpiphany).ToShortDateString Then
+                            If DatePicker.Value.ToShortDateString = DateAdd(DateInterval.Day, 21, SundayAfterEpiphany).ToShortDateString Then
                                 TriodionIndex = 245
                             End If
                         Case 4
-                            If DatePicker.Value.ToShortDateString = DateAdd(DateInterval.Day, 7, MondayAfterEpiphany).ToShortDateString Then
+                            If DatePicker.Value.ToShortDateString = DateAdd(DateInterval.Day, 7, SundayAfterEpiphany).ToShortDateString Then
                                 AfterCrossFeastIndex = 84
                                 TriodionIndex = 329
                             End If
-                            If DatePicker.Value.ToShortDateString = DateAdd(DateInterval.Day, 14, MondayAfterEpiphany).ToShortDateString Then
+                            If DatePicker.Value.ToShortDateString = DateAdd(DateInterval.Day, 14, SundayAfterEpiphany).ToShortDateString Then
                                 AfterCrossFeastIndex = 98
                                 TriodionIndex = 343
                             End If
-                            If DatePicker.Value.ToShortDateString = DateAdd(DateInterval.Day, 21, MondayAfterEpiphany).ToShortDateString Then
+                            If DatePicker.Value.ToShortDateString = DateAdd(DateInterval.Day, 21, SundayAfterEpiphany).ToShortDateString Then
                                 AfterCrossFeastIndex = 105
                                 TriodionIndex = 350
                             End If
-                            If DatePicker.Value.ToShortDateString = DateAdd(DateInterval.Day, 28, MondayAfterEpiphany).ToShortDateString Then
+                            If DatePicker.Value.ToShortDateString = DateAdd(DateInterval.Day, 28, SundayAfterEpiphany).ToShortDateString Then
                                 TriodionIndex = 245
                             End If
                     End Select

@@ -148,16 +148,15 @@ Partial Public Class HeadForm
     End Sub
 
     Private Sub PRINTcalendarBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PRINTcalendarBTN.Click
-        Dim OrigDayOfYear As Integer, OrigDate As Date, DayOfYear As Integer
+        Dim OrigYear As Integer, OrigDate As Date, DayOfYear As Integer
         Dim oExcel, oBooks, oSheet As Object
 
-        ' OrigDayOfYear holds the year of the picked date, not a day number; it also names the
-        ' saved file, e.g. CALENDAR2024.xlsx.
-        OrigDayOfYear = DatePicker.Value.Year
+        ' The picked date's year also names the saved file, e.g. CALENDAR2024.xlsx.
+        OrigYear = DatePicker.Value.Year
         OrigDate = DatePicker.Value
         ' "1/1/" reads the same in month-first and day-first cultures, so the string parses to
         ' January 1 either way.
-        DatePicker.Value = "1/1/" & OrigDayOfYear
+        DatePicker.Value = "1/1/" & OrigYear
         DayOfYear = DatePicker.Value.DayOfYear
         oExcel = CreateObject("Excel.Application")
         oBooks = oExcel.Workbooks.Add
@@ -170,11 +169,11 @@ Partial Public Class HeadForm
             MyExcelRoutine(oSheet, DayOfYear + 1)
             DatePicker.Value = DateAdd("d", 1, DatePicker.Value)
             DayOfYear = DatePicker.Value.DayOfYear
-        Loop Until DatePicker.Value.Year <> OrigDayOfYear
+        Loop Until DatePicker.Value.Year <> OrigYear
         ' The picked date is put back before the dialog, whether or not the file is saved.
         DatePicker.Value = OrigDate
         If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            oBooks.SaveAs(FolderBrowserDialog1.SelectedPath.ToString() & "/" & "CALENDAR" & OrigDayOfYear & ".xlsx")
+            oBooks.SaveAs(FolderBrowserDialog1.SelectedPath.ToString() & "/" & "CALENDAR" & OrigYear & ".xlsx")
             MsgBox("Completed Transfering to Excel", , "Operation Completed")
         End If
         ' Quit runs on both paths of the dialog.

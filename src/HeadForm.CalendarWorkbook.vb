@@ -19,7 +19,7 @@ Partial Public Class HeadForm
         Loop
         ' This runs before the M class check, so any M class from 1 to 4 replaces the Sunday
         ' style.
-        If DatePicker.Value.DayOfWeek = 0 Then
+        If DatePicker.Value.DayOfWeek = DayOfWeek.Sunday Then
             FeastSetting3Class(oSheet, r)
         End If
         If Val(M_ClassTextBox.Text.Trim) = 1 Then
@@ -64,9 +64,9 @@ Partial Public Class HeadForm
                 FeastSetting4Class(oSheet, r)
             End If
         End If
-        ' DayOfWeek 0 is Sunday and 6 is Saturday. A feast only counts when its name box has text.
+        ' A feast only counts when its name box has text.
         Select Case DatePicker.Value.DayOfWeek
-            Case 0 'SUN
+            Case DayOfWeek.Sunday
                 If SSUN_FeastTextBox.Text.Trim.Length > 0 And Val(SSUN_ClassTextBox.Text.Trim) <= Val(M_ClassTextBox.Text.Trim) Then
                     If Val(SSUN_ClassTextBox.Text.Trim) = 1 Then
                         FeastSetting1Class(oSheet, r)
@@ -81,7 +81,7 @@ Partial Public Class HeadForm
                         FeastSetting4Class(oSheet, r)
                     End If
                 End If
-            Case 6 'SAT
+            Case DayOfWeek.Saturday
                 If SSAT_FeastTextBox.Text.Trim.Length > 0 And Val(SSAT_ClassTextBox.Text.Trim) <= Val(M_ClassTextBox.Text.Trim) Then
                     If Val(SSAT_ClassTextBox.Text.Trim) = 1 Then
                         FeastSetting1Class(oSheet, r)
@@ -103,7 +103,7 @@ Partial Public Class HeadForm
         oSheet.Cells(r, 2).HorizontalAlignment = 3
         ' The tone is written only on Sundays. On other days column B keeps whatever it already
         ' holds.
-        If DatePicker.Value.DayOfWeek = 0 Then
+        If DatePicker.Value.DayOfWeek = DayOfWeek.Sunday Then
             oSheet.Cells(r, 2).Value = WeeklyTone
         End If
         oSheet.Cells(r, 3).Font.colorindex = 3

@@ -529,7 +529,7 @@ Partial Public Class HeadForm
         ' d1 is the month (3 or 4) and D is reused here as the day of that month.
         D = (S - i + D + d1 + 19) Mod 32
 
-        EasterD = New Date(CInt(Str(Y)), CInt(Str(d1)), CInt(Str(D)))
+        EasterD = New Date(CInt(Y), CInt(d1), CInt(D))
 
         ArabicMonth = ""
 

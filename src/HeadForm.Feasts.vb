@@ -364,8 +364,8 @@ Partial Public Class HeadForm
 
     Private Sub RemoveEmptyTextBoxes(MyPage As TabPage)
 
-        ' The order is taken from each box's Top as first seen, since the loop below rewrites Top and
-        ' would otherwise reorder the boxes. Only text boxes placed directly on the page are
+        ' The order is taken from each box's Top as first seen, since the loop below rewrites Top
+        ' and would otherwise reorder the boxes. Only text boxes placed directly on the page are
         ' handled.
         For Each box In MyPage.Controls.OfType(Of System.Windows.Forms.TextBox)
             If Not OriginalTextBoxTops.ContainsKey(box) Then OriginalTextBoxTops(box) = box.Top

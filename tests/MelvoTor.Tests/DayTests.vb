@@ -15,10 +15,12 @@ Public Class DayTests
                                              Window.OctaveMarker.Text, Window.DayPanel.BackColor.Name, Window.CalendarBoxMIDDLE.ForeColor.Name})
     End Function
 
+    Private Shared ReadOnly ForefathersSundayBoxes As String() = {"SUNDAY OF THE HOLY FOREFATHERS OF CHRIST", "St. Spyridon the Wonderworker", "5", "JN 20:11-18", "COL 3:4-11", "LK 14:16-24 ", "", "Cyan", "Black"}
+
     <Fact>
     Public Sub SundayComposesItsFeastsToneFastingAndReadings()
         Dim Lines = Page(#12/12/2027#)
-        Assert.Equal({"SUNDAY OF THE HOLY FOREFATHERS OF CHRIST", "St. Spyridon the Wonderworker", "5", "JN 20:11-18", "COL 3:4-11", "LK 14:16-24 ", "", "Cyan", "Black"}, Boxes())
+        Assert.Equal(ForefathersSundayBoxes, Boxes())
         Assert.Contains("SUNDAY OF THE HOLY FOREFATHERS OF CHRIST", Lines)
         Assert.Contains("MENAION FEAST CLASS: 3", Lines)
         Assert.Contains("TONE OF THE WEEK: 5", Lines)
@@ -80,7 +82,7 @@ Public Class DayTests
         Try
             Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
             Page(#12/12/2027#)
-            Assert.Equal({"SUNDAY OF THE HOLY FOREFATHERS OF CHRIST", "St. Spyridon the Wonderworker", "5", "JN 20:11-18", "COL 3:4-11", "LK 14:16-24 ", "", "Cyan", "Black"}, Boxes())
+            Assert.Equal(ForefathersSundayBoxes, Boxes())
         Finally
             Threading.Thread.CurrentThread.CurrentCulture = Before
         End Try

@@ -224,6 +224,12 @@ Partial Public Class HeadForm
         PictureBox1.BringToFront()
         PictureBox1.Visible = True
 
+        ' The fills run on the worker thread, so the binding sources pass no change on to their
+        ' bound controls until the worker has completed.
+        For Each Source As BindingSource In components.Components.OfType(Of BindingSource)()
+            Source.RaiseListChangedEvents = False
+        Next
+
         BackgroundWorker1.RunWorkerAsync()
 
     End Sub
@@ -281,6 +287,12 @@ Partial Public Class HeadForm
 
         overlaypanel.SendToBack()
         overlaypanel.Visible = False
+
+        ' Back on the window's thread, the bound controls take up the filled tables.
+        For Each Source As BindingSource In components.Components.OfType(Of BindingSource)()
+            Source.RaiseListChangedEvents = True
+            Source.ResetBindings(False)
+        Next
 
         ' Setting the date only after all fills lets the first composition read loaded tables.
         DatePicker.Value = Today

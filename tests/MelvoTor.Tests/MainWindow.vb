@@ -8,12 +8,24 @@ Public Module MainWindow
 
     Private Started As HeadForm
 
+    ' The bound controls whose text changed off the window's thread, from its start on.
+    Public ReadOnly ChangedOffItsThread As New List(Of String)
+
     Public Function Main() As HeadForm
         If Started Is Nothing Then
             Answer("W A R N I N G", Sub(f) Click(f, "YES"))
             Answer("CYBERTYPICON Version", Sub(f) Enter(f, "MASTER"))
             Started = OnUi(Function()
                                Dim Window As HeadForm = MelvoTor.My.MyProject.Forms.HeadForm
+                               Dim Ui = Threading.Thread.CurrentThread
+                               For Each Bound In AllControls(Window).Where(Function(c) c.DataBindings.Count > 0)
+                                   AddHandler Bound.TextChanged, Sub(s, e)
+                                                                     If Threading.Thread.CurrentThread Is Ui Then Return
+                                                                     SyncLock ChangedOffItsThread
+                                                                         ChangedOffItsThread.Add(CType(s, Control).Name)
+                                                                     End SyncLock
+                                                                 End Sub
+                               Next
                                Window.Show()
                                Return Window
                            End Function)

@@ -173,6 +173,15 @@ Public Class StartupTests
         End Try
     End Sub
 
+    ' The start fills the tables on a worker thread; the window's bound controls change on its own.
+    <Fact>
+    Public Sub StartFillsTheTablesWithoutChangingBoundControlsOffTheWindowsThread()
+        Main()
+        SyncLock ChangedOffItsThread
+            Assert.Empty(ChangedOffItsThread)
+        End SyncLock
+    End Sub
+
     ' CHECK_PASSWORD on the main window: which buttons each code shows, and what it refuses.
     <Theory>
     <InlineData("ABYAD", True, True, False)>
